@@ -1,0 +1,34 @@
+Public Class Form1Tests
+
+    ' PerformClick does nothing on a form that is not shown.
+    Private Shared Function Computed() As Form1
+        Dim f As New Form1
+        f.Show()
+        f.Controls("depth0").Text = "50"
+        f.Controls("wheight").Text = "3"
+        f.Controls("period").Text = "10"
+        f.Controls("slope").Text = "2"
+        f.Controls("depthb").Text = "5"
+        CType(f.Controls("Button1"), Button).PerformClick()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub ConfirmShowsSiteWaveLengthAndCriticalBreakerHeight()
+        Dim f = Computed()
+        Assert.Equal("67.64", f.Controls("lengthb").Text)
+        Assert.Equal("4.29", f.Controls("criticalH").Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ConfirmWithAnEmptyInputThrowsAndKeepsTheResults()
+        Dim f = Computed()
+        f.Controls("slope").Text = ""
+        Assert.Throws(Of FormatException)(Sub() CType(f.Controls("Button1"), Button).PerformClick())
+        Assert.Equal("67.64", f.Controls("lengthb").Text)
+        Assert.Equal("4.29", f.Controls("criticalH").Text)
+        f.Close()
+    End Sub
+
+End Class
