@@ -53,6 +53,6 @@ Public Class Form1
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-
+        Label7_Click(sender, e)
     End Sub
 End Class

@@ -31,4 +31,14 @@ Public Class Form1Tests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub ReenterEmptiesEveryInputAndBothResults()
+        Dim f = Computed()
+        CType(f.Controls("Button2"), Button).PerformClick()
+        For Each name In {"depth0", "wheight", "period", "slope", "depthb", "constA", "lengthb", "criticalH"}
+            Assert.Equal("", f.Controls(name).Text.Trim())
+        Next
+        f.Close()
+    End Sub
+
 End Class
