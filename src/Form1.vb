@@ -5,15 +5,20 @@ Public Class Form1
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim depth, time, c, H, slopeAngle As Double
-        ' Double.Parse throws on blank or non-numeric text, so one empty field stops the click
-        ' before any result changes.
-        depth = Double.Parse(depth0.Text)   '外海水深
-        time = Double.Parse(period.Text)  '外海波週期
-        c = Double.Parse(constA.Text)     '常數
-        H = Double.Parse(wheight.Text)    '外海波波高
-        slopeAngle = Double.Parse(slope.Text)  '雨坡面水平角
         Dim deepdepth, length, Hb As Double
-        deepdepth = Double.Parse(depthb.Text) '推算處水深
+        ' Double.Parse throws on blank or non-numeric text: one such field shows a message, and
+        ' no result changes.
+        Try
+            depth = Double.Parse(depth0.Text)   '外海水深
+            time = Double.Parse(period.Text)  '外海波週期
+            c = Double.Parse(constA.Text)     '常數
+            H = Double.Parse(wheight.Text)    '外海波波高
+            slopeAngle = Double.Parse(slope.Text)  '雨坡面水平角
+            deepdepth = Double.Parse(depthb.Text) '推算處水深
+        Catch ex As FormatException
+            MessageBox.Show("請在每一欄輸入數值")
+            Exit Sub
+        End Try
         ' Degrees to radians, e.g. 5° gives 0.0873.
         slopeAngle = (Math.PI * slopeAngle) / 180   '雨坡面水平角單位轉換
         '----------------------------------------

@@ -22,10 +22,21 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub ConfirmWithAnEmptyInputThrowsAndKeepsTheResults()
+    Public Sub ConfirmWithAnEmptyInputShowsAMessageAndKeepsTheResults()
         Dim f = Computed()
         f.Controls("slope").Text = ""
-        Assert.Throws(Of FormatException)(Sub() CType(f.Controls("Button1"), Button).PerformClick())
+        ' The message box runs its own loop, where this timer finds and closes it.
+        Dim shown As Form = Nothing
+        Dim closer As New Timer With {.Interval = 100}
+        AddHandler closer.Tick, Sub()
+                                    closer.Stop()
+                                    shown = Application.OpenForms(Application.OpenForms.Count - 1)
+                                    shown.Close()
+                                End Sub
+        closer.Start()
+        CType(f.Controls("Button1"), Button).PerformClick()
+        Assert.NotNull(shown)
+        Assert.NotSame(f, shown)
         Assert.Equal("67.64", f.Controls("lengthb").Text)
         Assert.Equal("4.29", f.Controls("criticalH").Text)
         f.Close()
