@@ -5,7 +5,7 @@ Public Class Form1
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim depth, time, c, H, slopeAngle As Double
-        Dim deepdepth, length, Hb As Double
+        Dim deepdepth, length As Double
         ' Double.Parse throws on blank or non-numeric text: one such field shows a message, and
         ' no result changes.
         Try
@@ -33,7 +33,6 @@ Public Class Form1
 
         '------------------------------------------------------------
         w.Breakwave(deepdepth, length, c, slopeAngle) '計算碎波高
-        Hb = w.Hb
         criticalH.Text = w.Hb.ToString("f2")
         '-----------------------------------------------------------------
     End Sub
