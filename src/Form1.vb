@@ -5,7 +5,7 @@ Public Class Form1
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim depth, time, c, H, slopeAngle As Double
-        Dim deepdepth, length As Double
+        Dim siteDepth, length As Double
         ' Double.Parse throws on blank or non-numeric text: one such field shows a message, and
         ' no result changes.
         Try
@@ -14,7 +14,7 @@ Public Class Form1
             c = Double.Parse(constA.Text)     '常數
             H = Double.Parse(wheight.Text)    '外海波波高
             slopeAngle = Double.Parse(slope.Text)  '雨坡面水平角
-            deepdepth = Double.Parse(depthb.Text) '推算處水深
+            siteDepth = Double.Parse(depthb.Text) '推算處水深
         Catch ex As FormatException
             MessageBox.Show("請在每一欄輸入數值")
             Exit Sub
@@ -28,11 +28,11 @@ Public Class Form1
         ' Save it now: the next Newton call overwrites w.L with the site wave length.
         length = w.L        '把L拿來存
         '------------------------------------------------------------
-        w.Newton(deepdepth, time)  '計算推算處波長
+        w.Newton(siteDepth, time)  '計算推算處波長
         lengthb.Text = w.L.ToString("f2") '把L拿來存
 
         '------------------------------------------------------------
-        w.Breakwave(deepdepth, length, c, slopeAngle) '計算碎波高
+        w.Breakwave(siteDepth, length, c, slopeAngle) '計算碎波高
         criticalH.Text = w.Hb.ToString("f2")
         '-----------------------------------------------------------------
     End Sub
